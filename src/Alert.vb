@@ -34,11 +34,11 @@ Public Class Alert
     ''' The timer ticks every second, so the button counts 4 down to 0 and cancels five seconds
     ''' after loading.
     ''' </summary>
-    Dim q As Integer = 5
+    Dim secondsLeft As Integer = 5
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        q = q - 1
-        btn2.Text = "取消 ( " & q & " )"
-        If q = 0 Then
+        secondsLeft = secondsLeft - 1
+        btn2.Text = "取消 ( " & secondsLeft & " )"
+        If secondsLeft = 0 Then
             btn2.PerformClick()
         End If
     End Sub
