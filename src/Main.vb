@@ -1,5 +1,5 @@
 Public Class Main
-    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load, Timer1.Tick
+    Private Sub ShowTime(sender As Object, e As EventArgs) Handles MyBase.Load, Timer1.Tick
         Label1.Text = Now.ToString("HH:mm:ss")
     End Sub
 
