@@ -1,5 +1,3 @@
-Imports DeskClock
-
 Public Class FormTests
     Implements IDisposable
 
